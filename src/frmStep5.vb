@@ -1,0 +1,257 @@
+Public Class frmStep5
+
+#Region "Class Level Declarations"
+
+    ''' <summary>
+    ''' This flag only drives the status line. It is set True after a successful save and False on
+    ''' any click in the grid.
+    ''' </summary>
+    Dim _dbUpdateState As Boolean = False
+
+#End Region
+
+#Region "Constructors"
+
+    Public Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+#End Region
+
+#Region "Properties"
+
+    Private Property DBUpdateState() As Boolean
+        Get
+            Return _dbUpdateState
+        End Get
+        Set(ByVal value As Boolean)
+            _dbUpdateState = value
+        End Set
+    End Property
+
+#End Region
+
+#Region "Form Events"
+
+    Private Sub frmStep5_Load(ByVal sender As System.Object, _
+                              ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ShowAll()
+
+    End Sub
+
+#End Region
+
+#Region "Control Events"
+
+    Private Sub lblShowAll_Click(ByVal sender As System.Object, _
+                                 ByVal e As System.EventArgs) Handles lblShowAll.Click
+
+        ShowAll()
+
+    End Sub
+
+#End Region
+
+#Region "Methods"
+
+    ''' <summary>
+    ''' The adapter clears the table before filling, so reloading all records throws away any edits
+    ''' that have not been saved yet.
+    ''' </summary>
+    Private Sub ShowAll()
+
+        ' To return all records, simply call the Fill method
+        CustomersTableAdapter.Fill(Me._customers_03DataSet.Customers)
+
+    End Sub
+
+    ''' <summary>
+    ''' Input of only spaces becomes an empty string and is still passed to the query.
+    ''' </summary>
+    Private Sub btnSearch_Click(ByVal sender As System.Object, _
+                                ByVal e As System.EventArgs) Handles btnSearch.Click
+
+        ' Notice the txtSearch varible is declared at the class level
+        ' You can access this variable 
+        ' any place within the class
+        Dim LastNameSearch As String = txtSearch.Text.Trim
+
+        ' To return specific records based
+        ' on the search criteria, call the Load method
+        CustomersTableAdapter.Load(Me._customers_03DataSet.Customers, LastNameSearch)
+
+    End Sub
+
+#End Region
+
+#Region "Control Events"
+
+    Private Sub CustomersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, _
+                                                        ByVal e As System.EventArgs) Handles CustomersBindingNavigatorSaveItem.Click
+
+        UpdateDB()
+
+    End Sub
+
+#End Region
+
+#Region "Methods"
+
+    Private Sub UpdateDB()
+
+        ' Pending edits must be committed to the table before Update runs, or Update will not see
+        ' them as changes.
+        CustomersBindingSource.EndEdit()
+
+        ' Update writes every pending insert, edit and delete in the table, not only the current
+        ' row, so a delete also saves any other unsaved edits.
+        Try
+            'This line of code is exactly what we need!
+
+            CustomersTableAdapter.Update(Me._customers_03DataSet.Customers)
+
+            'Everytime we do an update call, set the flags accordingly
+            DBUpdateState = True
+
+            'Then handle our statusbar
+            HandleStatusBar()
+
+        Catch ex As Exception
+
+            ' On failure the status line stays as it was, and the unsaved changes stay pending in
+            ' the table.
+            MessageBox.Show("An error occurred while updating this record. " & ex.Message, _
+                            "Mr. Grid Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+        End Try
+
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, _
+                                                 ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+
+        ' There is nothing to delete without a current data row
+        If CustomersDataGridView.CurrentRow Is Nothing OrElse CustomersDataGridView.CurrentRow.IsNewRow Then Exit Sub
+
+        ' Grab the User's last name and first name
+        'and have it available to use
+        Dim LastName As String = CustomersDataGridView.CurrentRow.Cells(2).Value.ToString
+        ' Cells are read by column position, so reordering the grid's columns changes which names
+        ' appear in the delete confirmation.
+        Dim FirstName As String = CustomersDataGridView.CurrentRow.Cells(1).Value.ToString
+
+        ' Now build the customer name
+        Dim CustomerName As Object = LastName & " " & FirstName
+
+        ' One way to capture the information found in the cell
+        ' is as follows:
+
+        Dim CurrentCellContent As String = CustomersDataGridView.CurrentCell.Value.ToString
+
+        ' However, recall that
+        ' With the DataGridView
+        ' when you delete a row
+        ' of information
+        ' it is ALWAYS relative to
+        ' selecting a row in the grid
+        ' Therefore also
+        ' You will almost always delete
+        ' by row
+
+        ' So Deleting you will do it by ROW
+
+        ' Let's beef up our orginal code!
+        Try
+
+            ' Button2 makes No the default, so pressing Enter does not delete, and any answer
+            ' other than Yes does nothing.
+            Select Case MessageBox.Show("Are you sure you want to delete " & CustomerName & "?", _
+                                        "Please Confirm delete", _
+                                        MessageBoxButtons.YesNo, _
+                                        MessageBoxIcon.Question, _
+                                        MessageBoxDefaultButton.Button2)
+
+                Case Windows.Forms.DialogResult.Yes
+
+
+                    ' The Count check keeps RemoveCurrent off an empty list. The removal is saved
+                    ' at once through UpdateDB, which reports its own errors, so the catch below
+                    ' only sees errors from the prompt or the removal.
+                    If CustomersBindingSource.Count > 0 Then
+
+                        ' If we got here, then we know we have a record(s)
+                        ' We can safely remove the current record
+                        ' RemoveCurrent automatically updates the DataGridView
+                        CustomersBindingSource.RemoveCurrent()
+
+                        ' So fine, we removed the record in the DataGridView
+                        ' What about the database!
+                        ' This is a little tricky
+                        ' In this case, we need to update the
+                        ' actual record to reflect the state of
+                        ' what we removed from the underlying
+                        ' DataGridView ... UGH!
+
+                        ' What are you going to do ?
+                        ' This is not trivial!
+                        ' We now have to sync up what
+                        ' we have in our underlying grid
+                        ' with our database
+                        ' The table adapter comes to the rescue here
+                        ' This is why it was wise to choose
+                        ' the wizard to do the work for us!
+
+                        ' Call the DB update method.
+                        ' If you don't do that. the record actually remains!
+                        'Call the update code
+                        UpdateDB()
+
+
+                    End If
+
+
+            End Select
+
+        Catch ex As Exception
+
+            MessageBox.Show("An error occurred while deleting this record. " & ex.Message, _
+                            "Mr. Grid Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+        End Try
+
+    End Sub
+
+    Private Sub CustomersDataGridView_MouseClick(ByVal sender As System.Object, _
+                                                 ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomersDataGridView.MouseClick
+        ' Any mouse click in the grid clears the update message.
+        DBUpdateState = False
+        HandleStatusBar()
+    End Sub
+
+#End Region
+
+#Region "StatusBar"
+
+    Private Sub HandleStatusBar()
+
+
+        If DBUpdateState Then
+            lblStatus.Text = "Your database has been updated"
+        Else
+            lblStatus.Text = String.Empty
+
+        End If
+
+
+    End Sub
+
+#End Region
+
+
+End Class
