@@ -196,7 +196,6 @@ Partial Class frmStep3
         '
         Me.CustomersBindingSource.DataMember = "Customers"
         Me.CustomersBindingSource.DataSource = Me._customers_03DataSet
-        Me.CustomersBindingSource.Sort = "LastName"
         '
         'CustomersTableAdapter
         '
@@ -489,6 +488,8 @@ Partial Class frmStep3
         Me.Text = "Access Databases Step 3: Using a Table and Trapping Errors"
         CType(Me._customers_03DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CustomersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource throws on Sort while it is initializing, so it is set after EndInit.
+        Me.CustomersBindingSource.Sort = "LastName"
         CType(Me.CustomersBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.CustomersBindingNavigator.ResumeLayout(False)
         Me.CustomersBindingNavigator.PerformLayout()
