@@ -443,7 +443,7 @@ Partial Class frmStep3
         'cboState
         '
         Me.cboState.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.CustomersBindingSource, "State", True))
-        Me.cboState.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomersBindingSource, "State", True))
+        ' No SelectedValue binding: with no DataSource it is always Nothing, and Mono writes that over State.
         Me.cboState.FormattingEnabled = True
         Me.cboState.Items.AddRange(New Object() {"CA", "NV", "AZ", "TX"})
         Me.cboState.Location = New System.Drawing.Point(371, 240)

@@ -6,6 +6,10 @@ Imports System.ComponentModel
 Public Class frmStep3
 
     Private Sub Step3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's bindings reset e.Cancel in their own Validating handler, so the check is hooked after them.
+        AddHandler CustIDTextBox.Validating, AddressOf TextBox_Validating
+        AddHandler LastNameTextBox.Validating, AddressOf TextBox_Validating
+        AddHandler FirstNameTextBox.Validating, AddressOf TextBox_Validating
         LoadDB()
     End Sub
     Private Sub LoadDB()
@@ -39,9 +43,9 @@ Public Class frmStep3
 
     Private Sub CustomersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersBindingNavigatorSaveItem.Click
 
-        ' Validate raises Validating on the control losing focus, so an empty required box cancels
-        ' it and nothing is saved.
-        If Me.Validate Then
+        ' ValidateChildren raises Validating on the boxes, so an empty required box cancels it and
+        ' nothing is saved. Mono's Validate is an empty stub that raises nothing.
+        If Me.ValidateChildren Then
             Try
 
                 ' Commits the pending edit in the bound text boxes to the row; without it the
@@ -58,7 +62,7 @@ Public Class frmStep3
             Catch ex As DataException
                 MessageBox.Show(ex.Message, "An ADO Error Occurred", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 LoadDB()
-            Catch ex As OleDb.OleDbException
+            Catch ex As Common.DbException
                 MessageBox.Show("I cannot access the database.", "A Server Error Occurred", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 LoadDB()
             End Try
@@ -67,7 +71,7 @@ Public Class frmStep3
     End Sub
 
 
-    Private Sub TextBox_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles FirstNameTextBox.Validating, LastNameTextBox.Validating, CustIDTextBox.Validating
+    Private Sub TextBox_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
 
         Dim SelectedTextBox As TextBox = CType(sender, TextBox)
 
@@ -79,6 +83,22 @@ Public Class frmStep3
 
         End If
 
+    End Sub
+
+    ' Mono's BindingSource neither moves to the row the navigator adds nor follows the current row when
+    ' the sort moves it, so the boxes would go on editing another row.
+    Private Sub CustomersBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As ListChangedEventArgs) Handles CustomersBindingSource.ListChanged
+        Select Case e.ListChangedType
+            Case ListChangedType.ItemAdded
+                If CType(CustomersBindingSource(e.NewIndex), DataRowView).IsNew Then CustomersBindingSource.Position = e.NewIndex
+            Case ListChangedType.ItemMoved
+                If e.OldIndex = CustomersBindingSource.Position Then CustomersBindingSource.Position = e.NewIndex
+        End Select
+    End Sub
+
+    ' Mono does not refresh the State box when the combo writes State, and the box is validated after it.
+    Private Sub cboState_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboState.SelectionChangeCommitted
+        StateTextBox.Text = cboState.Text
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
