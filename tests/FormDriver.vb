@@ -1,0 +1,52 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives a form as a user would: keys sent through a control's own key handling, and the message
+''' boxes it raises read and answered by a timer that ticks inside the box's modal loop.
+''' </summary>
+Friend Module FormDriver
+
+    Private ReadOnly MessageBoxForm As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MessageBox+MessageBoxForm")
+
+    Function Shown(Of T As {Form, New})() As T
+        Dim form As New T()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Sub Press(ByVal control As Control, ByVal key As Keys)
+        Dim message As Message = Message.Create(control.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {message})
+    End Sub
+
+    ''' <summary>A choice made in the combo's list, as a mouse click commits it.</summary>
+    Sub Choose(ByVal combo As ComboBox, ByVal item As String)
+        combo.SelectedItem = item
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action, answering each message box it shows with the button named, after onShown.
+    ''' Returns each box as "caption: text".
+    ''' </summary>
+    Function Answering(ByVal button As String, ByVal action As Action, Optional ByVal onShown As Action = Nothing) As List(Of String)
+        Dim boxes As New List(Of String)
+        Dim answered As New HashSet(Of Form)
+        Dim text As FieldInfo = MessageBoxForm.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is MessageBoxForm AndAlso answered.Add(f)).ToArray()
+                        boxes.Add(box.Text & ": " & CStr(text.GetValue(box)))
+                        If onShown IsNot Nothing Then onShown()
+                        box.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+        Return boxes
+    End Function
+
+End Module
