@@ -188,6 +188,8 @@ Partial Class frmStep4
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.Wheat
         DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
         Me.CustomersDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        ' Mono's grid drops or crashes on a row typed into its new row, so rows come from the navigator's Add new.
+        Me.CustomersDataGridView.AllowUserToAddRows = False
         Me.CustomersDataGridView.AutoGenerateColumns = False
         Me.CustomersDataGridView.BackgroundColor = System.Drawing.Color.Salmon
         Me.CustomersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

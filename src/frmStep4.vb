@@ -158,7 +158,11 @@ Public Class frmStep4
     Private Sub UpdateDB()
 
         ' Apply pending edits to the DataSource
+        ' Mono's BindingSource.EndEdit leaves the grid's open cell edit out, so the grid ends it first.
+        CustomersDataGridView.EndEdit()
         CustomersBindingSource.EndEdit()
+        ' Mono's grid shows a committed new row twice; a reset redraws the rows from the list.
+        CustomersBindingSource.ResetBindings(False)
 
         ' Begin Try-Catch Block
         Try
