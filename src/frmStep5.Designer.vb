@@ -206,11 +206,13 @@ Partial Class frmStep5
         DataGridViewCellStyle2.BackColor = System.Drawing.Color.Wheat
         DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Black
         Me.CustomersDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle2
+        ' Mono's grid drops or crashes on a row typed into its new row, so rows come from the navigator's Add new.
+        Me.CustomersDataGridView.AllowUserToAddRows = False
         Me.CustomersDataGridView.AutoGenerateColumns = False
         Me.CustomersDataGridView.BackgroundColor = System.Drawing.Color.Teal
         Me.CustomersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.CustomersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10})
-        Me.CustomersDataGridView.DataSource = Me.CustomersBindingSource2
+        Me.CustomersDataGridView.DataSource = Me.CustomersBindingSource
         Me.CustomersDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CustomersDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.CustomersDataGridView.Name = "CustomersDataGridView"

@@ -18,6 +18,8 @@ Public Class frmStep5
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' Mono lays a toolbar text box out at the width of its text, so the empty search box would have none.
+        txtSearch.TextBox.MinimumSize = New Size(100, 0)
 
     End Sub
 
@@ -107,7 +109,11 @@ Public Class frmStep5
 
         ' Pending edits must be committed to the table before Update runs, or Update will not see
         ' them as changes.
+        ' Mono's BindingSource.EndEdit leaves the grid's open cell edit out, so the grid ends it first.
+        CustomersDataGridView.EndEdit()
         CustomersBindingSource.EndEdit()
+        ' Mono's grid shows a committed new row twice; a reset redraws the rows from the list.
+        CustomersBindingSource.ResetBindings(False)
 
         ' Update writes every pending insert, edit and delete in the table, not only the current
         ' row, so a delete also saves any other unsaved edits.
