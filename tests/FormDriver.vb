@@ -1,8 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Drives a form as a user would: keys sent through a control's own key handling, and the message
-''' boxes it raises read and answered by a timer that ticks inside the box's modal loop.
+''' Drives a form as a user would: keys sent through a control's own key handling, clicks and cell
+''' edits through the grid, and the message boxes read and answered by a timer that ticks inside the
+''' box's modal loop.
 ''' </summary>
 Friend Module FormDriver
 
@@ -25,6 +26,26 @@ Friend Module FormDriver
         combo.SelectedItem = item
         GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
     End Sub
+
+    Sub TypeInto(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+    End Sub
+
+    Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToArray()
+    End Function
+
+    Sub ClickIn(ByVal grid As DataGridView)
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>Selects a row of the grid and presses Delete, answering the question it asks.</summary>
+    Function DeleteRow(ByVal grid As DataGridView, ByVal row As Integer, ByVal delete As ToolStripItem, ByVal answer As String) As List(Of String)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Return Answering(answer, Sub() delete.PerformClick())
+    End Function
 
     ''' <summary>
     ''' Runs the action, answering each message box it shows with the button named, after onShown.

@@ -1,0 +1,63 @@
+Public Class FrmStep5Tests
+    Implements IDisposable
+
+    Private ReadOnly file As String = FreshCopy()
+    Private ReadOnly form As frmStep5 = Shown(Of frmStep5)()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Function LastNamesAfterSearching(ByVal text As String) As String()
+        form.txtSearch.Text = text
+        form.btnSearch.PerformClick()
+        Return Column(form.CustomersDataGridView, 1)
+    End Function
+
+    <Fact>
+    Public Sub OpensWithEveryCustomer()
+        Assert.Equal({"1005", "1002", "1003", "1001", "1004"}, Column(form.CustomersDataGridView, 0))
+    End Sub
+
+    <Fact>
+    Public Sub SearchLeavesOnlyTheCustomersWithThatTrimmedLastName()
+        Assert.True(form.txtSearch.Bounds.Width > 0)
+        Assert.Equal({"Smith", "Smith"}, LastNamesAfterSearching("Smith"))
+        Assert.Equal({"Lee"}, LastNamesAfterSearching("  Lee "))
+        Assert.Empty(LastNamesAfterSearching("   "))
+    End Sub
+
+    <Fact>
+    Public Sub ShowAllBringsEveryCustomerBack()
+        LastNamesAfterSearching("Lee")
+        form.lblShowAll.PerformClick()
+        Assert.Equal({"1005", "1002", "1003", "1001", "1004"}, Column(form.CustomersDataGridView, 0))
+    End Sub
+
+    <Fact>
+    Public Sub SavesAnEditedCellAndShowsTheStatusUntilAClick()
+        TypeInto(form.CustomersDataGridView, 1, 5, "Sparks")
+        form.CustomersBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Sparks"}, Sql(file, "SELECT City FROM Customers WHERE CustID = '1002'"))
+        Assert.Equal("Your database has been updated", form.lblStatus.Text)
+        ClickIn(form.CustomersDataGridView)
+        Assert.Equal("", form.lblStatus.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DeletesTheRowSelectedInTheGrid()
+        Assert.Equal({"Please Confirm delete: Are you sure you want to delete Ann Lee?"}, DeleteRow(form.CustomersDataGridView, 2, form.BindingNavigatorDeleteItem, "Yes"))
+        Assert.Empty(Sql(file, "SELECT * FROM Customers WHERE CustID = '1003'"))
+        Assert.Equal(4, Sql(file, "SELECT * FROM Customers").Count)
+    End Sub
+
+    <Fact>
+    Public Sub AFailedSaveIsReported()
+        Sql(file, "UPDATE Customers SET Zip = '89999' WHERE CustID = '1002'")
+        TypeInto(form.CustomersDataGridView, 1, 5, "Carson")
+        Dim boxes As List(Of String) = Answering("OK", Sub() form.CustomersBindingNavigatorSaveItem.PerformClick())
+        Assert.StartsWith("Mr. Grid Error: An error occurred while updating this record. Concurrency violation", boxes.Single())
+        Assert.Equal("", form.lblStatus.Text)
+    End Sub
+
+End Class
