@@ -71,3 +71,16 @@ Friend Module FormDriver
     End Function
 
 End Module
+
+''' <summary>A test of one form, shown on a fresh copy of the database.</summary>
+Public MustInherit Class FormTests(Of T As {Form, New})
+    Implements IDisposable
+
+    Protected ReadOnly file As String = FreshCopy()
+    Protected ReadOnly form As T = Shown(Of T)()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+End Class

@@ -1,11 +1,11 @@
 Public Class FrmStep3Tests
-    Implements IDisposable
+    Inherits FormTests(Of frmStep3)
 
-    Private ReadOnly file As String = FreshCopy()
-    Private ReadOnly form As frmStep3 = Shown(Of frmStep3)()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
+    Private Sub AddCustomer(ByVal id As String, ByVal lastName As String, ByVal firstName As String)
+        form.BindingNavigatorAddNewItem.PerformClick()
+        form.CustIDTextBox.Text = id
+        form.LastNameTextBox.Text = lastName
+        form.FirstNameTextBox.Text = firstName
     End Sub
 
     Private Function Save() As List(Of String)
@@ -52,11 +52,8 @@ Public Class FrmStep3Tests
 
     <Fact>
     Public Sub AddsANewRecord()
-        form.BindingNavigatorAddNewItem.PerformClick()
+        AddCustomer("2001", "Young", "Amy")
         Assert.Equal("6", form.BindingNavigatorPositionItem.Text)
-        form.CustIDTextBox.Text = "2001"
-        form.LastNameTextBox.Text = "Young"
-        form.FirstNameTextBox.Text = "Amy"
         Save()
         Assert.Equal({"Young Amy"}, Sql(file, "SELECT LastName || ' ' || FirstName FROM Customers WHERE CustID = '2001'"))
         Assert.Equal("1005", Sql(file, "SELECT CustID FROM Customers WHERE LastName = 'Baker'").Single())
@@ -91,10 +88,7 @@ Public Class FrmStep3Tests
 
     <Fact>
     Public Sub ReportsACustomerNumberAlreadyTakenAndReloads()
-        form.BindingNavigatorAddNewItem.PerformClick()
-        form.CustIDTextBox.Text = "1001"
-        form.LastNameTextBox.Text = "Doe"
-        form.FirstNameTextBox.Text = "Jane"
+        AddCustomer("1001", "Doe", "Jane")
         Dim boxes As List(Of String) = Save()
         Assert.StartsWith("An ADO Error Occurred: ", boxes.Single())
         Assert.Contains("1001", boxes.Single())

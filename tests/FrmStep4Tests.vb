@@ -1,12 +1,5 @@
 Public Class FrmStep4Tests
-    Implements IDisposable
-
-    Private ReadOnly file As String = FreshCopy()
-    Private ReadOnly form As frmStep4 = Shown(Of frmStep4)()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits FormTests(Of frmStep4)
 
     <Fact>
     Public Sub OpensWithEveryCustomerAndStateAsADropDown()

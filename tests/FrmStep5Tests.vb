@@ -1,12 +1,5 @@
 Public Class FrmStep5Tests
-    Implements IDisposable
-
-    Private ReadOnly file As String = FreshCopy()
-    Private ReadOnly form As frmStep5 = Shown(Of frmStep5)()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits FormTests(Of frmStep5)
 
     Private Function LastNamesAfterSearching(ByVal text As String) As String()
         form.txtSearch.Text = text
