@@ -96,6 +96,15 @@ Public Class frmStep3
         End Select
     End Sub
 
+    ' Mono's navigator moves without validating the focused box or combo, so its value is written to the row first.
+    Private Sub NavigatorMove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click, BindingNavigatorAddNewItem.Click
+        If ActiveControl IsNot Nothing Then
+            For Each focusedBinding As Binding In ActiveControl.DataBindings
+                focusedBinding.WriteValue()
+            Next
+        End If
+    End Sub
+
     ' Mono does not refresh the State box when the combo writes State, and the box is validated after it.
     Private Sub cboState_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboState.SelectionChangeCommitted
         StateTextBox.Text = cboState.Text

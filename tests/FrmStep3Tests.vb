@@ -51,6 +51,18 @@ Public Class FrmStep3Tests
     End Sub
 
     <Fact>
+    Public Sub KeepsWhatWasTypedOrPickedWhenMovingBeforeSaving()
+        form.CityTextBox.Focus()
+        form.CityTextBox.Text = "Mesa"
+        Press(form.CityTextBox, Keys.PageDown)
+        form.cboState.Focus()
+        Choose(form.cboState, "AZ")
+        form.BindingNavigatorMoveNextItem.PerformClick()
+        Save()
+        Assert.Equal({"Mesa NV", "Reno AZ"}, Sql(file, "SELECT City || ' ' || State FROM Customers WHERE CustID IN ('1005', '1002') ORDER BY CustID DESC"))
+    End Sub
+
+    <Fact>
     Public Sub AddsANewRecord()
         AddCustomer("2001", "Young", "Amy")
         Assert.Equal("6", form.BindingNavigatorPositionItem.Text)
