@@ -67,6 +67,9 @@ Public Class frmStep4
                                                  ByVal e As System.EventArgs) _
                                                  Handles BindingNavigatorDeleteItem.Click
 
+        ' Mono's grid keeps a cell's open edit on the row index, and writes it into the row that moves up there.
+        Me.CustomersDataGridView.EndEdit()
+
         ' Nothing to delete when no existing row is selected
         If Me.CustomersDataGridView.CurrentRow Is Nothing OrElse _
            Me.CustomersDataGridView.CurrentRow.IsNewRow Then
@@ -129,6 +132,14 @@ Public Class frmStep4
         End Try
 
 
+    End Sub
+
+    ' Mono's BindingSource does not move to the row the navigator adds, so typing would go into the old row.
+    Private Sub CustomersBindingSource_ListChanged(ByVal sender As Object, _
+                                                   ByVal e As System.ComponentModel.ListChangedEventArgs) _
+                                                   Handles CustomersBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso _
+           CType(Me.CustomersBindingSource(e.NewIndex), DataRowView).IsNew Then Me.CustomersBindingSource.Position = e.NewIndex
     End Sub
 
     ''' <summary>

@@ -142,6 +142,9 @@ Public Class frmStep5
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, _
                                                  ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
 
+        ' Mono's grid keeps a cell's open edit on the row index, and writes it into the row that moves up there.
+        CustomersDataGridView.EndEdit()
+
         ' There is nothing to delete without a current data row
         If CustomersDataGridView.CurrentRow Is Nothing OrElse CustomersDataGridView.CurrentRow.IsNewRow Then Exit Sub
 
@@ -231,6 +234,13 @@ Public Class frmStep5
 
         End Try
 
+    End Sub
+
+    ' Mono's BindingSource does not move to the row the navigator adds, so typing would go into the old row.
+    Private Sub CustomersBindingSource_ListChanged(ByVal sender As System.Object, _
+                                                   ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CustomersBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso _
+           CType(CustomersBindingSource(e.NewIndex), DataRowView).IsNew Then CustomersBindingSource.Position = e.NewIndex
     End Sub
 
     Private Sub CustomersDataGridView_MouseClick(ByVal sender As System.Object, _

@@ -10,11 +10,11 @@ Public Class FrmStep4Tests
 
     <Fact>
     Public Sub SavesAddedAndEditedRowsAndShowsTheStatusUntilAClick()
+        TypeInto(form.CustomersDataGridView, 1, 5, "Sparks")
         form.BindingNavigatorAddNewItem.PerformClick()
-        TypeInto(form.CustomersDataGridView, 5, 0, "2001")
+        TypeInto(form.CustomersDataGridView, form.CustomersDataGridView.CurrentCell.RowIndex, 0, "2001")
         TypeInto(form.CustomersDataGridView, 5, 1, "Young")
         TypeInto(form.CustomersDataGridView, 5, 2, "Amy")
-        TypeInto(form.CustomersDataGridView, 1, 5, "Sparks")
         form.CustomersBindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"Sparks"}, Sql(file, "SELECT City FROM Customers WHERE CustID = '1002'"))
         Assert.Equal({"Young Amy"}, Sql(file, "SELECT LastName || ' ' || FirstName FROM Customers WHERE CustID = '2001'"))
@@ -28,8 +28,10 @@ Public Class FrmStep4Tests
     Public Sub DeletesTheSelectedRowOnlyWhenTheUserSaysYes()
         Assert.Equal({"Please Confirm delete: Are you sure you want to delete Ann Lee?"}, DeleteRow(form.CustomersDataGridView, 2, form.BindingNavigatorDeleteItem, "No"))
         Assert.Equal(5, Sql(file, "SELECT * FROM Customers").Count)
-        DeleteRow(form.CustomersDataGridView, 2, form.BindingNavigatorDeleteItem, "Yes")
+        TypeInto(form.CustomersDataGridView, 2, 0, "1003")
+        Answering("Yes", Sub() form.BindingNavigatorDeleteItem.PerformClick())
         Assert.Empty(Sql(file, "SELECT * FROM Customers WHERE CustID = '1003'"))
+        Assert.Equal({"Smith John"}, Sql(file, "SELECT LastName || ' ' || FirstName FROM Customers WHERE CustID = '1001'"))
         Assert.Equal({"1005", "1002", "1001", "1004"}, Column(form.CustomersDataGridView, 0))
         Assert.Equal("Your database has been updated", form.lblStatus.Text)
     End Sub

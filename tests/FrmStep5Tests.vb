@@ -28,10 +28,14 @@ Public Class FrmStep5Tests
     End Sub
 
     <Fact>
-    Public Sub SavesAnEditedCellAndShowsTheStatusUntilAClick()
+    Public Sub SavesAddedAndEditedRowsAndShowsTheStatusUntilAClick()
         TypeInto(form.CustomersDataGridView, 1, 5, "Sparks")
+        form.BindingNavigatorAddNewItem.PerformClick()
+        TypeInto(form.CustomersDataGridView, form.CustomersDataGridView.CurrentCell.RowIndex, 0, "2001")
+        TypeInto(form.CustomersDataGridView, 5, 1, "Young")
         form.CustomersBindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"Sparks"}, Sql(file, "SELECT City FROM Customers WHERE CustID = '1002'"))
+        Assert.Equal({"Young"}, Sql(file, "SELECT LastName FROM Customers WHERE CustID = '2001'"))
         Assert.Equal("Your database has been updated", form.lblStatus.Text)
         ClickIn(form.CustomersDataGridView)
         Assert.Equal("", form.lblStatus.Text)
@@ -39,8 +43,10 @@ Public Class FrmStep5Tests
 
     <Fact>
     Public Sub DeletesTheRowSelectedInTheGrid()
-        Assert.Equal({"Please Confirm delete: Are you sure you want to delete Ann Lee?"}, DeleteRow(form.CustomersDataGridView, 2, form.BindingNavigatorDeleteItem, "Yes"))
+        TypeInto(form.CustomersDataGridView, 2, 0, "1003")
+        Assert.Equal({"Please Confirm delete: Are you sure you want to delete Ann Lee?"}, Answering("Yes", Sub() form.BindingNavigatorDeleteItem.PerformClick()))
         Assert.Empty(Sql(file, "SELECT * FROM Customers WHERE CustID = '1003'"))
+        Assert.Equal({"Smith John"}, Sql(file, "SELECT LastName || ' ' || FirstName FROM Customers WHERE CustID = '1001'"))
         Assert.Equal(4, Sql(file, "SELECT * FROM Customers").Count)
     End Sub
 
