@@ -68,7 +68,8 @@ Public Class frmStep4
                                                  Handles BindingNavigatorDeleteItem.Click
 
         ' Mono's grid keeps a cell's open edit on the row index, and writes it into the row that moves up there.
-        Me.CustomersDataGridView.EndEdit()
+        ' A value the table refuses keeps the edit open; DataError has reported it, and nothing is deleted.
+        If Not Me.CustomersDataGridView.EndEdit() Then Exit Sub
 
         ' Nothing to delete when no existing row is selected
         If Me.CustomersDataGridView.CurrentRow Is Nothing OrElse _
@@ -142,6 +143,16 @@ Public Class frmStep4
            CType(Me.CustomersBindingSource(e.NewIndex), DataRowView).IsNew Then Me.CustomersBindingSource.Position = e.NewIndex
     End Sub
 
+    ' Mono's grid shows no message when the table refuses a typed value, and keeps it in the open cell.
+    Private Sub CustomersDataGridView_DataError(ByVal sender As Object, _
+                                                ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) _
+                                                Handles CustomersDataGridView.DataError
+        MessageBox.Show("An error occurred while updating this record. " & e.Exception.Message, _
+                        "Mr. Grid Error", _
+                        MessageBoxButtons.OK, _
+                        MessageBoxIcon.Hand)
+    End Sub
+
     ''' <summary>
     ''' Any click on the grid clears the "updated" message, so it shows only until the next click.
     ''' </summary>
@@ -168,15 +179,16 @@ Public Class frmStep4
     ''' </summary>
     Private Sub UpdateDB()
 
-        ' Apply pending edits to the DataSource
-        ' Mono's BindingSource.EndEdit leaves the grid's open cell edit out, so the grid ends it first.
-        CustomersDataGridView.EndEdit()
-        CustomersBindingSource.EndEdit()
-        ' Mono's grid shows a committed new row twice; a reset redraws the rows from the list.
-        CustomersBindingSource.ResetBindings(False)
-
         ' Begin Try-Catch Block
         Try
+            ' Apply pending edits to the DataSource
+            ' Mono's BindingSource.EndEdit leaves the grid's open cell edit out, so the grid ends it first.
+            ' A value the table refuses stays in the cell, and the grid's DataError has reported it.
+            If Not CustomersDataGridView.EndEdit() Then Exit Sub
+            CustomersBindingSource.EndEdit()
+            ' Mono's grid shows a committed new row twice; a reset redraws the rows from the list.
+            CustomersBindingSource.ResetBindings(False)
+
             ' Access the Customers TableAdapter class
             CustomersTableAdapter.Update(Me._customers_03DataSet.Customers)
 

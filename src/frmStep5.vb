@@ -69,6 +69,8 @@ Public Class frmStep5
     Private Sub ShowAll()
 
         ' To return all records, simply call the Fill method
+        ' Mono's grid loses every row when the list is refilled under an open cell edit, so the edit is dropped first.
+        CustomersDataGridView.CancelEdit()
         CustomersTableAdapter.Fill(Me._customers_03DataSet.Customers)
 
     End Sub
@@ -86,6 +88,8 @@ Public Class frmStep5
 
         ' To return specific records based
         ' on the search criteria, call the Load method
+        ' Mono's grid loses every row when the list is refilled under an open cell edit, so the edit is dropped first.
+        CustomersDataGridView.CancelEdit()
         CustomersTableAdapter.Load(Me._customers_03DataSet.Customers, LastNameSearch)
 
     End Sub
@@ -107,17 +111,18 @@ Public Class frmStep5
 
     Private Sub UpdateDB()
 
-        ' Pending edits must be committed to the table before Update runs, or Update will not see
-        ' them as changes.
-        ' Mono's BindingSource.EndEdit leaves the grid's open cell edit out, so the grid ends it first.
-        CustomersDataGridView.EndEdit()
-        CustomersBindingSource.EndEdit()
-        ' Mono's grid shows a committed new row twice; a reset redraws the rows from the list.
-        CustomersBindingSource.ResetBindings(False)
-
-        ' Update writes every pending insert, edit and delete in the table, not only the current
-        ' row, so a delete also saves any other unsaved edits.
         Try
+            ' Pending edits must be committed to the table before Update runs, or Update will not see
+            ' them as changes.
+            ' Mono's BindingSource.EndEdit leaves the grid's open cell edit out, so the grid ends it first.
+            ' A value the table refuses stays in the cell, and the grid's DataError has reported it.
+            If Not CustomersDataGridView.EndEdit() Then Exit Sub
+            CustomersBindingSource.EndEdit()
+            ' Mono's grid shows a committed new row twice; a reset redraws the rows from the list.
+            CustomersBindingSource.ResetBindings(False)
+
+            ' Update writes every pending insert, edit and delete in the table, not only the current
+            ' row, so a delete also saves any other unsaved edits.
             'This line of code is exactly what we need!
 
             CustomersTableAdapter.Update(Me._customers_03DataSet.Customers)
@@ -143,7 +148,8 @@ Public Class frmStep5
                                                  ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
 
         ' Mono's grid keeps a cell's open edit on the row index, and writes it into the row that moves up there.
-        CustomersDataGridView.EndEdit()
+        ' A value the table refuses keeps the edit open; DataError has reported it, and nothing is deleted.
+        If Not CustomersDataGridView.EndEdit() Then Exit Sub
 
         ' There is nothing to delete without a current data row
         If CustomersDataGridView.CurrentRow Is Nothing OrElse CustomersDataGridView.CurrentRow.IsNewRow Then Exit Sub
@@ -241,6 +247,13 @@ Public Class frmStep5
                                                    ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CustomersBindingSource.ListChanged
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso _
            CType(CustomersBindingSource(e.NewIndex), DataRowView).IsNew Then CustomersBindingSource.Position = e.NewIndex
+    End Sub
+
+    ' Mono's grid shows no message when the table refuses a typed value, and keeps it in the open cell.
+    Private Sub CustomersDataGridView_DataError(ByVal sender As System.Object, _
+                                                ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles CustomersDataGridView.DataError
+        MessageBox.Show("An error occurred while updating this record. " & e.Exception.Message, _
+                        "Mr. Grid Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub CustomersDataGridView_MouseClick(ByVal sender As System.Object, _

@@ -48,7 +48,8 @@ Friend Module FormDriver
     End Function
 
     ''' <summary>
-    ''' Runs the action, answering each message box it shows with the button named, after onShown.
+    ''' Runs the action, answering each message box it shows with the button named, after onShown;
+    ''' a box without that button is closed.
     ''' Returns each box as "caption: text".
     ''' </summary>
     Function Answering(ByVal button As String, ByVal action As Action, Optional ByVal onShown As Action = Nothing) As List(Of String)
@@ -61,7 +62,8 @@ Friend Module FormDriver
                     For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is MessageBoxForm AndAlso answered.Add(f)).ToArray()
                         boxes.Add(box.Text & ": " & CStr(text.GetValue(box)))
                         If onShown IsNot Nothing Then onShown()
-                        box.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                        Dim answer As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = button)
+                        If answer Is Nothing Then box.Close() Else answer.PerformClick()
                     Next
                 End Sub
             timer.Start()

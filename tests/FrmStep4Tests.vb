@@ -48,4 +48,18 @@ Public Class FrmStep4Tests
         Assert.Equal("", form.lblStatus.Text)
     End Sub
 
+    <Fact>
+    Public Sub ACustomerNumberTheTableRefusesIsReportedAndNothingIsSavedOrDeleted()
+        TypeInto(form.CustomersDataGridView, 1, 0, "1001")
+        Dim refused As String = "Mr. Grid Error: An error occurred while updating this record. Column 'CustID' is constrained to be unique."
+        Assert.StartsWith(refused, Answering("OK", Sub() form.CustomersBindingNavigatorSaveItem.PerformClick()).Single())
+        Assert.StartsWith(refused, Answering("OK", Sub() form.BindingNavigatorDeleteItem.PerformClick()).Single())
+        Assert.Equal({"1001 Smith", "1002 Garcia"}, Sql(file, "SELECT CustID || ' ' || LastName FROM Customers WHERE CustID IN ('1001', '1002') ORDER BY CustID"))
+        Assert.Equal("", form.lblStatus.Text)
+        form.CustomersDataGridView.CancelEdit()
+        form.BindingNavigatorAddNewItem.PerformClick()
+        Dim boxes As List(Of String) = Answering("OK", Sub() form.CustomersBindingNavigatorSaveItem.PerformClick())
+        Assert.Equal({"Mr. Grid Error: An error occurred while updating this record. Column 'CustID' does not allow nulls."}, boxes)
+    End Sub
+
 End Class

@@ -3,7 +3,7 @@ Public Class FrmStep5Tests
 
     Private Function LastNamesAfterSearching(ByVal text As String) As String()
         form.txtSearch.Text = text
-        form.btnSearch.PerformClick()
+        Assert.Empty(Answering("OK", Sub() form.btnSearch.PerformClick()))
         Return Column(form.CustomersDataGridView, 1)
     End Function
 
@@ -16,6 +16,7 @@ Public Class FrmStep5Tests
     Public Sub SearchLeavesOnlyTheCustomersWithThatTrimmedLastName()
         Assert.True(form.txtSearch.Bounds.Width > 0)
         Assert.Equal({"Smith", "Smith"}, LastNamesAfterSearching("Smith"))
+        TypeInto(form.CustomersDataGridView, 1, 5, "Mesa")
         Assert.Equal({"Lee"}, LastNamesAfterSearching("  Lee "))
         Assert.Empty(LastNamesAfterSearching("   "))
     End Sub
@@ -23,7 +24,8 @@ Public Class FrmStep5Tests
     <Fact>
     Public Sub ShowAllBringsEveryCustomerBack()
         LastNamesAfterSearching("Lee")
-        form.lblShowAll.PerformClick()
+        TypeInto(form.CustomersDataGridView, 0, 0, "99")
+        Assert.Empty(Answering("OK", Sub() form.lblShowAll.PerformClick()))
         Assert.Equal({"1005", "1002", "1003", "1001", "1004"}, Column(form.CustomersDataGridView, 0))
     End Sub
 
@@ -57,6 +59,9 @@ Public Class FrmStep5Tests
         Dim boxes As List(Of String) = Answering("OK", Sub() form.CustomersBindingNavigatorSaveItem.PerformClick())
         Assert.StartsWith("Mr. Grid Error: An error occurred while updating this record. Concurrency violation", boxes.Single())
         Assert.Equal("", form.lblStatus.Text)
+        TypeInto(form.CustomersDataGridView, 2, 0, "1001")
+        boxes = Answering("OK", Sub() form.CustomersBindingNavigatorSaveItem.PerformClick())
+        Assert.StartsWith("Mr. Grid Error: An error occurred while updating this record. Column 'CustID' is constrained to be unique.", boxes.Single())
     End Sub
 
 End Class
