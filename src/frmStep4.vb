@@ -86,11 +86,11 @@ Public Class frmStep4
         Dim objDeleteItem As Object
 
         ' Assign values to the string and generic object variables
-        Dim senior As String = Me.CustomersDataGridView.CurrentRow.Cells(2).Value.ToString
+        Dim strFirstName As String = Me.CustomersDataGridView.CurrentRow.Cells(2).Value.ToString
         ' Cells 1 and 2 are LastName and FirstName in the designer column order. Reordering the
         ' columns changes the name shown, for example "Ann Lee".
-        Dim nextLast As String = Me.CustomersDataGridView.CurrentRow.Cells(1).Value.ToString
-        objDeleteItem = senior & " " & nextLast
+        Dim strLastName As String = Me.CustomersDataGridView.CurrentRow.Cells(1).Value.ToString
+        objDeleteItem = strFirstName & " " & strLastName
 
         ' Get the value of the current cell
         strDeleteItem = Me.CustomersDataGridView.CurrentCell.Value.ToString

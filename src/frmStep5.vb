@@ -156,13 +156,13 @@ Public Class frmStep5
 
         ' Grab the User's last name and first name
         'and have it available to use
-        Dim LastName As String = CustomersDataGridView.CurrentRow.Cells(2).Value.ToString
+        Dim FirstName As String = CustomersDataGridView.CurrentRow.Cells(2).Value.ToString
         ' Cells are read by column position, so reordering the grid's columns changes which names
         ' appear in the delete confirmation.
-        Dim FirstName As String = CustomersDataGridView.CurrentRow.Cells(1).Value.ToString
+        Dim LastName As String = CustomersDataGridView.CurrentRow.Cells(1).Value.ToString
 
         ' Now build the customer name
-        Dim CustomerName As Object = LastName & " " & FirstName
+        Dim CustomerName As Object = FirstName & " " & LastName
 
         ' One way to capture the information found in the cell
         ' is as follows:
