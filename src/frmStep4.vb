@@ -79,9 +79,6 @@ Public Class frmStep4
             Exit Sub
         End If
 
-        ' Declare a string variable to store the name of the Item to be deleted
-        Dim strDeleteItem As String
-
         ' Declare a generic object variable to store the full name of the Item to be deleted
         Dim objDeleteItem As Object
 
@@ -91,9 +88,6 @@ Public Class frmStep4
         ' columns changes the name shown, for example "Ann Lee".
         Dim strLastName As String = Me.CustomersDataGridView.CurrentRow.Cells(1).Value.ToString
         objDeleteItem = strFirstName & " " & strLastName
-
-        ' Get the value of the current cell
-        strDeleteItem = Me.CustomersDataGridView.CurrentCell.Value.ToString
 
 
         ' Begin Try-Catch block

@@ -164,11 +164,6 @@ Public Class frmStep5
         ' Now build the customer name
         Dim CustomerName As Object = FirstName & " " & LastName
 
-        ' One way to capture the information found in the cell
-        ' is as follows:
-
-        Dim CurrentCellContent As String = CustomersDataGridView.CurrentCell.Value.ToString
-
         ' However, recall that
         ' With the DataGridView
         ' when you delete a row
